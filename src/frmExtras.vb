@@ -11,7 +11,7 @@ Public Class frmExtras
 
     Private Sub about_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles about.Click
         ' The form is shown modeless, and each click creates a new instance.
-        Dim frm As New frmAbout
+        Dim frm As New Global._landeFen.about
         frm.Show()
     End Sub
 

@@ -38,5 +38,29 @@ Namespace My.Resources
                 resourceCulture = value
             End Set
         End Property
+
+        Friend ReadOnly Property footer_320_40() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("footer_320_40", resourceCulture), Global.System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property toolbarbgk_320_50() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("toolbarbgk_320_50", resourceCulture), Global.System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property footer_480_80() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("footer_480_80", resourceCulture), Global.System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property toolbarbgk_480_100() As Global.System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("toolbarbgk_480_100", resourceCulture), Global.System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace
