@@ -2,15 +2,9 @@
 Public Class ExtrasTests
     Inherits ProgramTest
 
-    Private Shared Function ShowExtras() As frmExtras
-        Dim extras As New frmExtras()
-        extras.Show()
-        Return extras
-    End Function
-
     <Fact>
     Sub ItsPicturesOpenTheirScreensAndLinks()
-        Dim extras As frmExtras = ShowExtras()
+        Dim extras As frmExtras = Shown(Of frmExtras)()
         Tap(extras.help)
         Dim help As frmHelp = OpenForm(Of frmHelp)()
         Assert.Contains("http://www.downloads.example/windowsmobile/gsplayer_ppc.cab", help.lblHelp.Text)
@@ -29,7 +23,7 @@ Public Class ExtrasTests
 
     <Fact>
     Sub ShareComposesATextToTheChosenContactOrIsCancelled()
-        Dim extras As frmExtras = ShowExtras()
+        Dim extras As frmExtras = Shown(Of frmExtras)()
         Using cancel As New DialogAnswerer(DialogResult.Cancel)
             Tap(extras.share)
             Assert.Equal({"Choose Contact", "Action cancelled by user."}, cancel.Texts)
@@ -48,7 +42,7 @@ Public Class ExtrasTests
 
     <Fact>
     Sub UpdateOffersANewerVersionOrSaysItIsTheLatest()
-        Dim extras As frmExtras = ShowExtras()
+        Dim extras As frmExtras = Shown(Of frmExtras)()
         Using answers As New DialogAnswerer(DialogResult.No)
             Tap(extras.update)
             UseVersionService(NewerVersionService)

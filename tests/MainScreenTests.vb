@@ -6,10 +6,10 @@ Public Class MainScreenTests
     Sub LoadChecksThePlayerAndTheVersion()
         Using answers As New DialogAnswerer(DialogResult.No)
             UseVersionService(NewerVersionService)
-            Call New frmMain().Show()
+            Shown(Of frmMain)()
             SetInstallDir("")
             UseVersionService(1)
-            Call New frmMain().Show()
+            Shown(Of frmMain)()
             Assert.Equal({"There is new update available, would you like to download it now?",
                           "You can download this update at anytime by selecting the extras option.",
                           "GSPlayer is required and was not found. Would you like to download it now?",
@@ -21,8 +21,7 @@ Public Class MainScreenTests
     <Fact>
     Sub StationStartsGSPlayerFromItsInstallFolder()
         Using answers As New DialogAnswerer(DialogResult.OK)
-            Dim main As New frmMain()
-            main.Show()
+            Dim main As frmMain = Shown(Of frmMain)()
             Assert.Equal("GSPlayer2.exe http://icecast3.landefen.com/classicrock", NextLaunch(Sub() Tap(main.rock)))
             Assert.Empty(answers.Texts)
         End Using
@@ -32,8 +31,7 @@ Public Class MainScreenTests
     Sub StationWithoutGSPlayerSaysItWasNotFound()
         SetInstallDir(Path.GetTempPath())
         Using answers As New DialogAnswerer(DialogResult.OK)
-            Dim main As New frmMain()
-            main.Show()
+            Dim main As frmMain = Shown(Of frmMain)()
             Tap(main.jazz)
             Assert.Equal({"The GSPlayer was not found on this device. Please check the help area for more information."}, answers.Texts)
         End Using
@@ -41,8 +39,7 @@ Public Class MainScreenTests
 
     <Fact>
     Sub ExtrasOpensTheExtrasScreen()
-        Dim main As New frmMain()
-        main.Show()
+        Dim main As frmMain = Shown(Of frmMain)()
         Tap(main.extra)
         Assert.True(OpenForm(Of frmExtras)().Visible)
     End Sub

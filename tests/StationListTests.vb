@@ -6,8 +6,7 @@ Public Class StationListTests
 
     ''' <summary>Shows form1 filling the screen, as it is maximized on the phone.</summary>
     Private Shared Function ShowStationList() As form1
-        Dim list As New form1()
-        list.Show()
+        Dim list As form1 = Shown(Of form1)()
         list.Bounds = Screen.PrimaryScreen.Bounds
         Return list
     End Function
@@ -69,8 +68,7 @@ Public Class StationListTests
 
     <Fact>
     Sub AboutLogoOpensTheWebSite()
-        Dim screen As New about()
-        screen.Show()
+        Dim screen As about = Shown(Of about)()
         Assert.Equal("iexplore.exe http://www.landefen.example", NextLaunch(Sub() Tap(screen.PictureBox1)))
     End Sub
 End Class

@@ -28,6 +28,12 @@ Module Ui
         GetType(Control).GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {e})
     End Sub
 
+    Function Shown(Of T As {Form, New})() As T
+        Dim form As New T()
+        form.Show()
+        Return form
+    End Function
+
     Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().LastOrDefault()
     End Function
