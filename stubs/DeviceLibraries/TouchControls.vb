@@ -68,11 +68,12 @@ Namespace mirabyte.Mobile.TouchControls
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
-            If LeftImage IsNot Nothing Then
-                e.Graphics.DrawImage(LeftImage, SpaceLeft, (Height - LeftImage.Height) \ 2)
+            Dim leftButton As Image = LeftImage, rightButton As Image = RightImage
+            If leftButton IsNot Nothing Then
+                e.Graphics.DrawImage(leftButton, SpaceLeft, (Height - leftButton.Height) \ 2)
             End If
-            If RightImage IsNot Nothing Then
-                e.Graphics.DrawImage(RightImage, Width - SpaceRight - RightImage.Width, (Height - RightImage.Height) \ 2)
+            If rightButton IsNot Nothing Then
+                e.Graphics.DrawImage(rightButton, Width - SpaceRight - rightButton.Width, (Height - rightButton.Height) \ 2)
             End If
         End Sub
     End Class
@@ -91,10 +92,11 @@ Namespace mirabyte.Mobile.TouchControls
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
+            Dim leftButton As Image = LeftImage, rightButton As Image = RightImage
             Dim left As Integer = SpaceLeft + LeftButtonTextSpacing
-            If LeftImage IsNot Nothing Then left += LeftImage.Width
+            If leftButton IsNot Nothing Then left += leftButton.Width
             Dim right As Integer = Width - SpaceRight - RightButtonTextSpacing
-            If RightImage IsNot Nothing Then right -= RightImage.Width
+            If rightButton IsNot Nothing Then right -= rightButton.Width
             Using brush As New SolidBrush(ForeColor), format As New StringFormat()
                 format.Alignment = HorizontalAlignment
                 format.LineAlignment = VerticalAlignment
