@@ -50,18 +50,19 @@ Public Class frmExtras
     Private Sub share_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles share.Click
         Try
             Cursor.Current = Cursors.WaitCursor
-            Dim dlg As New Microsoft.WindowsMobile.Forms.ChooseContactDialog()
-            Dim result As DialogResult = dlg.ShowDialog()
-            ' On cancel the handler returns before the compose step, so no SMS form opens.
-            If result = DialogResult.OK Then
-                Cursor.Current = Cursors.Default
-                Dim SelectedContact As Microsoft.WindowsMobile.PocketOutlook.Contact = dlg.SelectedContact
-                Contact = SelectedContact.MobileTelephoneNumber
-            Else
-                Cursor.Current = Cursors.Default
-                MessageBox.Show("Action cancelled by user.", "landeFen Mobile", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
-                Exit Sub
-            End If
+            Using dlg As New Microsoft.WindowsMobile.Forms.ChooseContactDialog()
+                Dim result As DialogResult = dlg.ShowDialog()
+                ' On cancel the handler returns before the compose step, so no SMS form opens.
+                If result = DialogResult.OK Then
+                    Cursor.Current = Cursors.Default
+                    Dim SelectedContact As Microsoft.WindowsMobile.PocketOutlook.Contact = dlg.SelectedContact
+                    Contact = SelectedContact.MobileTelephoneNumber
+                Else
+                    Cursor.Current = Cursors.Default
+                    MessageBox.Show("Action cancelled by user.", "landeFen Mobile", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+                    Exit Sub
+                End If
+            End Using
         Catch ex As Exception
             Cursor.Current = Cursors.Default
 

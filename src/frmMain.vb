@@ -301,8 +301,9 @@ Public Class frmMain
     Sub FindFile()
         ' Reads InstallDir from the GSPlayer key. Every station handler appends "\GSPlayer2.exe"
         ' to it, so "\Program Files\GSPlayer" becomes "\Program Files\GSPlayer\GSPlayer2.exe". The
-        ' third argument is returned only when the key exists but has no InstallDir value.
-        excelPath = Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Apps\GreenSoftware GSPlayer", "InstallDir", "Key does not exist")
+        ' third argument, "", is returned when the key exists but has no InstallDir value, so Load
+        ' then offers the player download.
+        excelPath = Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Apps\GreenSoftware GSPlayer", "InstallDir", "")
 
     End Sub
 

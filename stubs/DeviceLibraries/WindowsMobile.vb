@@ -43,6 +43,7 @@ Namespace Microsoft.WindowsMobile.Forms
     ''' Lists the contacts and returns the chosen one as SelectedContact when OK is pressed.
     ''' </summary>
     Public Class ChooseContactDialog
+        Inherits System.ComponentModel.Component
         Public Property SelectedContact As PocketOutlook.Contact
 
         Public Function ShowDialog() As DialogResult
