@@ -4,7 +4,7 @@ Imports System.Reflection
 Public Class frmMain
 
     Dim destination As String
-    Dim excelPath As String
+    Dim playerPath As String
 
     Private Sub extra_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles extra.Click
         ' A new frmExtras is created and shown non-modally on every tap. Earlier instances are not
@@ -22,13 +22,13 @@ Public Class frmMain
     Private Sub EightMusic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EightMusic.Click
         Try
             Cursor.Current = Cursors.WaitCursor
-            Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/80s")
+            Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/80s")
             ' Reached only if Process.Start returned without throwing.
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             Try
                 Cursor.Current = Cursors.WaitCursor
-                Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/80s")
+                Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/80s")
                 Cursor.Current = Cursors.Default
             Catch ex2 As Exception
                 ' The cursor reset after Process.Start was skipped by the exception, so it has to
@@ -43,12 +43,12 @@ Public Class frmMain
     Private Sub NineMusic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NineMusic.Click
         Try
             Cursor.Current = Cursors.WaitCursor
-            Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/90s")
+            Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/90s")
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             Try
                 Cursor.Current = Cursors.WaitCursor
-                Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/90s")
+                Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/90s")
                 Cursor.Current = Cursors.Default
             Catch ex2 As Exception
                 Cursor.Current = Cursors.Default
@@ -60,12 +60,12 @@ Public Class frmMain
     Private Sub country_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles country.Click
         Try
             Cursor.Current = Cursors.WaitCursor
-            Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/country")
+            Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/country")
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             Try
                 Cursor.Current = Cursors.WaitCursor
-                Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/country")
+                Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/country")
                 Cursor.Current = Cursors.Default
             Catch ex2 As Exception
                 Cursor.Current = Cursors.Default
@@ -77,12 +77,12 @@ Public Class frmMain
     Private Sub rock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rock.Click
         Try
             Cursor.Current = Cursors.WaitCursor
-            Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/classicrock")
+            Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/classicrock")
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             Try
                 Cursor.Current = Cursors.WaitCursor
-                Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/classicrock")
+                Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/classicrock")
                 Cursor.Current = Cursors.Default
             Catch ex2 As Exception
                 Cursor.Current = Cursors.Default
@@ -94,12 +94,12 @@ Public Class frmMain
     Private Sub oldies_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles oldies.Click
         Try
             Cursor.Current = Cursors.WaitCursor
-            Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/oldies")
+            Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/oldies")
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             Try
                 Cursor.Current = Cursors.WaitCursor
-                Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/oldies")
+                Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/oldies")
                 Cursor.Current = Cursors.Default
             Catch ex2 As Exception
                 Cursor.Current = Cursors.Default
@@ -111,12 +111,12 @@ Public Class frmMain
     Private Sub mix_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mix.Click
         Try
             Cursor.Current = Cursors.WaitCursor
-            Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/mix")
+            Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/mix")
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             Try
                 Cursor.Current = Cursors.WaitCursor
-                Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/mix")
+                Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/mix")
                 Cursor.Current = Cursors.Default
             Catch ex2 As Exception
                 Cursor.Current = Cursors.Default
@@ -128,12 +128,12 @@ Public Class frmMain
     Private Sub jamz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles jamz.Click
         Try
             Cursor.Current = Cursors.WaitCursor
-            Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/jamz")
+            Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/jamz")
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             Try
                 Cursor.Current = Cursors.WaitCursor
-                Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/jamz")
+                Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/jamz")
                 Cursor.Current = Cursors.Default
             Catch ex2 As Exception
                 Cursor.Current = Cursors.Default
@@ -145,12 +145,12 @@ Public Class frmMain
     Private Sub jazz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles jazz.Click
         Try
             Cursor.Current = Cursors.WaitCursor
-            Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/smoothjazz")
+            Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/smoothjazz")
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             Try
                 Cursor.Current = Cursors.WaitCursor
-                Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/smoothjazz")
+                Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/smoothjazz")
                 Cursor.Current = Cursors.Default
             Catch ex2 As Exception
                 Cursor.Current = Cursors.Default
@@ -162,12 +162,12 @@ Public Class frmMain
     Private Sub comedy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comedy.Click
         Try
             Cursor.Current = Cursors.WaitCursor
-            Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/comedy")
+            Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/comedy")
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             Try
                 Cursor.Current = Cursors.WaitCursor
-                Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/comedy")
+                Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/comedy")
                 Cursor.Current = Cursors.Default
             Catch ex2 As Exception
                 Cursor.Current = Cursors.Default
@@ -179,12 +179,12 @@ Public Class frmMain
     Private Sub alternative_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles alternative.Click
         Try
             Cursor.Current = Cursors.WaitCursor
-            Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/alternative")
+            Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/alternative")
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             Try
                 Cursor.Current = Cursors.WaitCursor
-                Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/alternative")
+                Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/alternative")
                 Cursor.Current = Cursors.Default
             Catch ex2 As Exception
                 Cursor.Current = Cursors.Default
@@ -196,12 +196,12 @@ Public Class frmMain
     Private Sub hitz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hitz.Click
         Try
             Cursor.Current = Cursors.WaitCursor
-            Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/hitz")
+            Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/hitz")
             Cursor.Current = Cursors.Default
         Catch ex As Exception
             Try
                 Cursor.Current = Cursors.WaitCursor
-                Process.Start(excelPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/hitz")
+                Process.Start(playerPath & "\GSPlayer2.exe", "http://icecast3.landefen.com/hitz")
                 Cursor.Current = Cursors.Default
             Catch ex2 As Exception
                 Cursor.Current = Cursors.Default
@@ -212,14 +212,14 @@ Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Must run before the check below, which reads excelPath.
+        ' Must run before the check below, which reads playerPath.
         FindFile()
 
         Try
             ' Registry.GetValue yields Nothing when the GSPlayer key is absent. In VB, Nothing
             ' compares equal to "", so an absent key takes the Else branch and offers the player
             ' download.
-            If excelPath <> "" Then
+            If playerPath <> "" Then
 
             Else
                 Dim result As DialogResult
@@ -303,7 +303,7 @@ Public Class frmMain
         ' to it, so "\Program Files\GSPlayer" becomes "\Program Files\GSPlayer\GSPlayer2.exe". The
         ' third argument, "", is returned when the key exists but has no InstallDir value, so Load
         ' then offers the player download.
-        excelPath = Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Apps\GreenSoftware GSPlayer", "InstallDir", "")
+        playerPath = Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Apps\GreenSoftware GSPlayer", "InstallDir", "")
 
     End Sub
 
