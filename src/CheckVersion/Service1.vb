@@ -29,7 +29,7 @@ Namespace CheckVersion
             Dim results() As Object = Me.Invoke("CheckVersion", New Object() {Version})
             ' Element 0 is the web method's return value. It comes back untyped, so callers must
             ' cast it.
-            Return CType(results(0), Object)
+            Return results(0)
         End Function
 
         Public Function BeginCheckVersion(ByVal Version As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
@@ -41,7 +41,7 @@ Namespace CheckVersion
         ''' </summary>
         Public Function EndCheckVersion(ByVal asyncResult As System.IAsyncResult) As Object
             Dim results() As Object = Me.EndInvoke(asyncResult)
-            Return CType(results(0), Object)
+            Return results(0)
         End Function
     End Class
 End Namespace
